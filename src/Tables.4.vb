@@ -74,8 +74,8 @@ Partial Friend Class Tables
 
         'fix anomaly of Accu/Speed 3 images moving to 0,0 when using single highscores file & no labels being visible.
         Dim offset1 As Point
-        offset1.X = 184
-        offset1.Y = 288
+        ' SpdAccFrame's place in the form, (184, 288) as designed, or as the form's font scaled it.
+        offset1 = Me.PointToClient(SpdAccFrame.PointToScreen(New Point(0, 0)))
         ' Each label becomes a child of a bar, with its screen position converted to the bar's
         ' client coordinates, so Transparent shows the bar behind the text.
         Oldpoint = Me.PointToScreen(Accuracy3a.Location)

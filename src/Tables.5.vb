@@ -38,6 +38,45 @@ Partial Class Tables
 		
 		fs.Close()
 	End Sub
+	Private Sub UpdateHighScores()
+		Dim i, j, k As Short
+		Dim sx As String
+		Dim fs As System.IO.StreamWriter
+		
+		
+		LoadScores()
+		' The score goes above the first row whose score, the number that ends top10(j, 2), it beats.
+		For j = 0 To 9
+			If score > Val(Mid(Trim(top10(j, 2)), InStrRev(Trim(top10(j, 2)), " ") + 1)) Then Exit For
+		Next 
+		If j > 9 Then Exit Sub
+		For i = 9 To j + 1 Step -1
+			For k = 0 To 3
+				top10(i, k) = top10(i - 1, k)
+			Next 
+		Next 
+		sx = Trim(Str(spe))
+		top10(j, 0) = nameofuser
+		top10(j, 1) = String.Format("{0:dd-MM-yy}", Today)
+		top10(j, 2) = RSet(Trim(Str(acc)), 3) & "% @" & sx & RSet(Trim(Str(score)), 12 - Len(sx))
+		' Flags: "1" first marks the newest row, and the last is tenopt (0: up to x10, 1: up to x12).
+		top10(j, 3) = "1 " & Trim(Str(tenopt))
+		
+		fs = New System.IO.StreamWriter(highf1)
+		fs.WriteLine("MELBEREN TABLES TESTER TOP 10 SCORES")
+		fs.WriteLine("Updated at " & String.Format("{0:HH:mm}", TimeOfDay) & " on " & String.Format("{0:dd-MM-yy}", Today))
+		fs.WriteLine("")
+		fs.WriteLine("")
+		
+		For i = 0 To 9
+			If i <> j Then top10(i, 3) = "0" & Mid(top10(i, 3), 2)
+			sx = Trim(Str(i + 1))
+			' The same columns as ZeroTopTen writes, so that LoadScores reads each field back.
+			fs.WriteLine(Space(2 - Len(sx)) & sx & "  " & LSet(top10(i, 0), 20) & " " & LSet(top10(i, 1), 10) & " " & top10(i, 2) & "  " & top10(i, 3))
+		Next 
+		
+		fs.Close()
+	End Sub
 	Private Sub Get_User_Name()
 		
 		Dim lngRet As Integer

@@ -36,21 +36,11 @@ Partial Friend Class Tables
 	''' </summary>
 	Private Declare Function GetUserName Lib "advapi32.dll"  Alias "GetUserNameA"(ByVal lpBuffer As String, ByRef nSize As Integer) As Integer
 	
-	''' <summary>
-	''' Declared without bounds, so the array is Nothing until a ReDim sizes both dimensions.
-	''' Indexing it before then throws NullReferenceException.
-	''' </summary>
-	Private top10 (,) As String
-	
 	Private tableopt As Short
 	Private numtabsel As Short
 	Private tenopt As Short
 	Private numqopt As Short
 	Private prevq As String
-	''' <summary>
-	''' Like top10, this starts as Nothing and needs a ReDim before any element is read or written.
-	''' </summary>
-	Private answers () As Short
 	Private rightans As Short
 	Private done As Short
 	Private correct As Short
@@ -63,10 +53,6 @@ Partial Friend Class Tables
 	''' </summary>
 	Private timegone As Integer
 	Private tableset As Short
-	''' <summary>
-	''' Also Nothing until a ReDim gives it bounds.
-	''' </summary>
-	Private mistakes () As Short
 	Private acc As Short
 	Private spe As Short
 	Private score As Integer
