@@ -101,8 +101,8 @@ Partial Friend Class Tables
 
         ' Application.Exit raises FormClosing again on every open form, this one included.
         ' IsClosing is already True by then, so the check above is skipped and the user is not
-        ' asked twice.
-        If IsClosing Then Application.Exit()
+        ' asked twice, and Exit is not called again from inside itself.
+        If IsClosing And e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
 
     End Sub
 

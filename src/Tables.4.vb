@@ -631,6 +631,7 @@ TryAgain: On Error Resume Next
             Dim tarare As Control() = Me.Controls.Find("_UserName_" & j, True)
             Dim ta As Label = DirectCast(tarare(0), Label)
             ta.Text = top10(j, 0)
+            ta.ForeColor = System.Drawing.Color.Blue
             top10(j, 1) = Trim(Mid(line, 26, 10))
             Dim tarare0 As Control() = Me.Controls.Find("_UserScoreDate_" & j, True)
             Dim ta0 As Label = DirectCast(tarare0(0), Label)
@@ -640,8 +641,8 @@ TryAgain: On Error Resume Next
             Dim ta1 As Label = DirectCast(tarare1(0), Label)
             ta1.Text = top10(j, 2)
             top10(j, 3) = Mid(line, 57, 3)
-            ' A first flag character of "1" turns the name red. The last flag character picks the
-            ' score colour.
+            ' A first flag character of "1" turns the name red, from the blue set above. The last flag
+            ' character picks the score colour.
             If Strings.Left(top10(j, 3), 1) = "1" Then
                 Dim tarare2 As Control() = Me.Controls.Find("_UserName_" & j, True)
                 Dim ta2 As Label = DirectCast(tarare2(0), Label)
