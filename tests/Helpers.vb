@@ -72,7 +72,8 @@ Friend Module Helpers
     End Function
 
     Function WrongAnswer(f As Tables) As Label
-        Return AnswerLabels(f).First(Function(l) l IsNot RightAnswer(f))
+        Dim right As Label = RightAnswer(f)
+        Return AnswerLabels(f).First(Function(l) l IsNot right)
     End Function
 
     ' Answers `wrong` questions wrongly, each followed by Go on, then `right` rightly.
