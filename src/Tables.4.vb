@@ -307,7 +307,7 @@ Partial Friend Class Tables
                 TestTimer.Enabled = True
                 SetQuestion()
             End If
-        Else
+        ElseIf Not resultvisible Then 'End Test stays focused under the results
             ShowResults()
         End If
     End Sub
@@ -325,6 +325,7 @@ Partial Friend Class Tables
         ' stopped on the next line.
         If paused Then Pausing(0)
         TestTimer.Enabled = False
+        answered = True 'The answer labels stay clickable under the results
         Pause.Enabled = False
         UpdateHighScores()
         ResultFrame.Visible = True

@@ -166,6 +166,12 @@ Public Class TablesTests
             If limit = 0 Then f.Start.PerformClick() Else Answer(f, 1)
             Assert.True(f.ResultFrame.Visible)
             Assert.False(f.Pause.Enabled)
+            Dim done As String = f.Answered2.Text
+            Click(RightAnswer(f))
+            Assert.Equal(done, f.Answered2.Text)
+            Dim top10 As String = File.ReadAllText(HiScores)
+            f.Start.PerformClick()
+            Assert.Equal(top10, File.ReadAllText(HiScores))
             f.ContinueBtn.PerformClick()
             Assert.False(f.ResultFrame.Visible)
             Assert.Equal("Start", f.Start.Text)
