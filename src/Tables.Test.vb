@@ -19,9 +19,7 @@ Partial Friend Class Tables
         Question.Text = ""
         prevq = ""
         For i = 0 To 5
-            Dim tarare As Control() = Me.Controls.Find("_Answer_" & i, True)
-            Dim ta As Label = DirectCast(tarare(0), Label)
-            ta.Text = ""
+            DirectCast(Me.Controls.Find("_Answer_" & i, True)(0), Label).Text = ""
         Next i
         _RightWrong_0.Visible = True
         _RightWrong_1.Visible = False
@@ -42,9 +40,7 @@ Partial Friend Class Tables
         score = 0
         Question.ForeColor = Color.Black
         For i = 0 To 5
-            Dim tarare As Control() = Me.Controls.Find("_Answer_" & i, True)
-            Dim ta As Label = DirectCast(tarare(0), Label)
-            ta.ForeColor = Color.Black
+            DirectCast(Me.Controls.Find("_Answer_" & i, True)(0), Label).ForeColor = Color.Black
         Next i
         ' Start over (N = 2) only clears counters and display. Files and label placement are
         ' handled once.
@@ -107,8 +103,7 @@ Partial Friend Class Tables
         Dim i As Short
         Dim Table As CheckBox
         For i = 0 To 10
-            Dim tarare As Control() = Me.Controls.Find("_Table_" & i, True)
-            Table = DirectCast(tarare(0), Global.System.Windows.Forms.CheckBox)
+            Table = DirectCast(Me.Controls.Find("_Table_" & i, True)(0), CheckBox)
             ' N is used directly as CheckState: 0 is Unchecked and 1 is Checked.
             Table.CheckState = N
         Next i
@@ -137,8 +132,7 @@ Partial Friend Class Tables
         Start.Text = "Start"
         Start.BackColor = Color.FromArgb(0, 191, 0)
         For i = 0 To 10
-            Dim tarare As Control() = Me.Controls.Find("_Table_" & i, True)
-            Table = DirectCast(tarare(0), Global.System.Windows.Forms.CheckBox)
+            Table = DirectCast(Me.Controls.Find("_Table_" & i, True)(0), CheckBox)
             Table.Enabled = True
         Next i
         _TenTwelve_0.Enabled = True
@@ -232,8 +226,7 @@ Partial Friend Class Tables
             Pause.Text = "Go on"
             HideQA(N)
             If N = 1 Then
-                Dim tarare As Control() = Me.Controls.Find("_Answer_" & rightans, True)
-                Answer = DirectCast(tarare(0), Label)
+                Answer = DirectCast(Me.Controls.Find("_Answer_" & rightans, True)(0), Label)
                 Answer.ForeColor = Color.Black
             End If
         Else
@@ -242,8 +235,7 @@ Partial Friend Class Tables
             Pause.Text = "Pause"
             Question.ForeColor = Color.Black
             For i = 0 To 5
-                Dim tarare As Control() = Me.Controls.Find("_Answer_" & i, True)
-                Answer = DirectCast(tarare(0), Label)
+                Answer = DirectCast(Me.Controls.Find("_Answer_" & i, True)(0), Label)
                 Answer.ForeColor = Color.Black
             Next i
         End If
@@ -265,8 +257,7 @@ Partial Friend Class Tables
         ' clickable, so Answer_Click guards with answered and paused.
         If N = 0 Then Question.ForeColor = Question.BackColor
         For i = 0 To 5
-            Dim tarare As Control() = Me.Controls.Find("_Answer_" & i, True)
-            Answer = DirectCast(tarare(0), Label)
+            Answer = DirectCast(Me.Controls.Find("_Answer_" & i, True)(0), Label)
             Answer.ForeColor = Answer.BackColor
         Next i
     End Sub
@@ -293,8 +284,7 @@ Partial Friend Class Tables
                 Initialize(2)
                 Pause.Enabled = True
                 For i = 0 To 10
-                    Dim tarare As Control() = Me.Controls.Find("_Table_" & i, True)
-                    Table = DirectCast(tarare(0), Global.System.Windows.Forms.CheckBox)
+                    Table = DirectCast(Me.Controls.Find("_Table_" & i, True)(0), CheckBox)
                     Table.Enabled = False
                 Next i
                 _TenTwelve_0.Enabled = False
@@ -393,9 +383,7 @@ Partial Friend Class Tables
                     If mistakes(j) > 0 Then Result = Result & Trim(Str(j + 1)) & "(" & Trim(Str(mistakes(j))) & "),"
                 Next j
                 If Len(Result) > 1 Then Result = Strings.Left(Result, Len(Result) - 1)
-                Dim ta0 As Control() = Me.Controls.Find("_TablesRes_" & i + 1, True)
-                Dim tar As Label = DirectCast(ta0(0), Label)
-                tar.Text = Result
+                DirectCast(Me.Controls.Find("_TablesRes_" & i + 1, True)(0), Label).Text = Result
             Next i
         End If
         ' Filled rows move up so no empty row sits above a filled one. This block runs first so a
@@ -454,8 +442,7 @@ Partial Friend Class Tables
         Loop
         prevq = tempq
         For i = 0 To 5
-            Dim tarare As Control() = Me.Controls.Find("_Answer_" & i, True)
-            Answer = DirectCast(tarare(0), Label)
+            Answer = DirectCast(Me.Controls.Find("_Answer_" & i, True)(0), Label)
             answers(i) = 0
             Answer.Text = ""
         Next i
@@ -500,8 +487,7 @@ Partial Friend Class Tables
         Loop Until found = True
         For i = 0 To 5
             j = Int(Rnd() * 6)
-            Dim tarare As Control() = Me.Controls.Find("_Answer_" & j, True)
-            Answer = DirectCast(tarare(0), Label)
+            Answer = DirectCast(Me.Controls.Find("_Answer_" & j, True)(0), Label)
             If Answer.Text = "" Then
                 ' answers(0) is placed first, so rightans names the label holding the right
                 ' product. Answer_Click compares it with the clicked label's TabIndex, so each
@@ -609,6 +595,7 @@ Partial Friend Class Tables
         Dim F As StreamReader
         Dim line As String
         Dim j As Short
+        Dim UserName, UserScore As Label
         If Not FileExist(highf1) Then
             ZeroTopTen() 'Write file with zeros
         End If
@@ -629,39 +616,27 @@ TryAgain: On Error Resume Next
         For j = 0 To 9
             line = F.ReadLine
             top10(j, 0) = Trim(Mid(line, 5, 20))
-            Dim tarare As Control() = Me.Controls.Find("_UserName_" & j, True)
-            Dim ta As Label = DirectCast(tarare(0), Label)
-            ta.Text = top10(j, 0)
-            ta.ForeColor = System.Drawing.Color.Blue
+            UserName = DirectCast(Me.Controls.Find("_UserName_" & j, True)(0), Label)
+            UserName.Text = top10(j, 0)
+            UserName.ForeColor = System.Drawing.Color.Blue
             top10(j, 1) = Trim(Mid(line, 26, 10))
-            Dim tarare0 As Control() = Me.Controls.Find("_UserScoreDate_" & j, True)
-            Dim ta0 As Label = DirectCast(tarare0(0), Label)
-            ta0.Text = top10(j, 1)
+            DirectCast(Me.Controls.Find("_UserScoreDate_" & j, True)(0), Label).Text = top10(j, 1)
             top10(j, 2) = Mid(line, 37, 18)
-            Dim tarare1 As Control() = Me.Controls.Find("_UserScore_" & j, True)
-            Dim ta1 As Label = DirectCast(tarare1(0), Label)
-            ta1.Text = top10(j, 2)
+            UserScore = DirectCast(Me.Controls.Find("_UserScore_" & j, True)(0), Label)
+            UserScore.Text = top10(j, 2)
             top10(j, 3) = Mid(line, 57, 3)
             ' A first flag character of "1" turns the name red, from the blue set above. The last flag
             ' character picks the score colour.
             If Strings.Left(top10(j, 3), 1) = "1" Then
-                Dim tarare2 As Control() = Me.Controls.Find("_UserName_" & j, True)
-                Dim ta2 As Label = DirectCast(tarare2(0), Label)
-                ta2.ForeColor = System.Drawing.Color.Red
+                UserName.ForeColor = System.Drawing.Color.Red
             End If
             Select Case Strings.Right(top10(j, 3), 1)
                 Case "-"
-                    Dim tarare3 As Control() = Me.Controls.Find("_UserScore_" & j, True)
-                    Dim ta3 As Label = DirectCast(tarare3(0), Label)
-                    ta3.ForeColor = System.Drawing.Color.Blue
+                    UserScore.ForeColor = System.Drawing.Color.Blue
                 Case "0"
-                    Dim tarare3 As Control() = Me.Controls.Find("_UserScore_" & j, True)
-                    Dim ta3 As Label = DirectCast(tarare3(0), Label)
-                    ta3.ForeColor = System.Drawing.Color.DarkGreen
+                    UserScore.ForeColor = System.Drawing.Color.DarkGreen
                 Case "1"
-                    Dim tarare3 As Control() = Me.Controls.Find("_UserScore_" & j, True)
-                    Dim ta3 As Label = DirectCast(tarare3(0), Label)
-                    ta3.ForeColor = System.Drawing.Color.DarkMagenta
+                    UserScore.ForeColor = System.Drawing.Color.DarkMagenta
             End Select
         Next j
         F.Close()
