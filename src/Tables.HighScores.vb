@@ -106,12 +106,12 @@ Partial Class Tables
 		End If
 	End Sub
 
-	Private Function TwipsToPixelsX(ByVal intPixels As Integer) As Integer
+	Private Function TwipsToPixelsX(ByVal intTwips As Integer) As Integer
 		
 		Dim g As System.Drawing.Graphics
 		g = Me.CreateGraphics
 		' 1440 twips make an inch, so at 96 DPI 1440 becomes 96 pixels.
-		TwipsToPixelsX = intPixels * g.DpiX / 1440
+		TwipsToPixelsX = intTwips * g.DpiX / 1440
 		g.Dispose()
 	End Function
 	Private Sub MnuExit_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles mnuExit.Click

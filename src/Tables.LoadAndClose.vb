@@ -64,7 +64,7 @@ Partial Friend Class Tables
         ' Dir returns an empty string when nothing matches, so any other result counts as found. A
         ' name with wildcards counts as found if any file matches it. The call also restarts the
         ' search that a later Dir with no argument would continue.
-        FileExist = IIf(Dir(sFileName) <> "", True, False)
+        FileExist = Dir(sFileName) <> ""
     End Function
 
     Private Sub Tables_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -4,7 +4,7 @@ Partial Friend Class Tables
 
     Private Sub Initialize(ByVal N As Short) 'N = 0 when initially executed (all indexes start at 0)
         'N > 0 when Start Over needed
-        Dim x, D As String
+        Dim D As String
         Dim F As StreamReader
         Dim i As Short
         Dim Newpoint, Oldpoint As Point
@@ -48,7 +48,6 @@ Partial Friend Class Tables
         Pause.Enabled = False
         highf1 = My.Application.Info.DirectoryPath & "\HiScores\H1_Tables.txt"
         D = My.Application.Info.DirectoryPath & "\Files\Password.txt"
-        x = ""
         passwordon = False
         If FileExist(D) Then
             F = New StreamReader(D)
@@ -269,7 +268,7 @@ Partial Friend Class Tables
     End Sub
 
     Private Sub Start_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Start.Click
-        Dim i, k As Short
+        Dim i As Short
         My.Computer.Audio.Stop()
         My.Computer.Audio.Play(My.Resources.SOUNDS_CLICK09, AudioPlayMode.Background)
         Dim Table As CheckBox
@@ -277,7 +276,7 @@ Partial Friend Class Tables
             If numtabsel < 1 Then
                 My.Computer.Audio.Stop()
                 My.Computer.Audio.Play(My.Resources.SOUNDS_BOING01, AudioPlayMode.Background)
-                k = MsgBox("You haven't selected any tables to be tested on", 48, "Tables Tester")
+                MsgBox("You haven't selected any tables to be tested on", MsgBoxStyle.Exclamation, "Tables Tester")
             Else
                 Start.Text = "End Test"
                 Start.BackColor = Color.FromArgb(0, 191, 0)
@@ -304,10 +303,9 @@ Partial Friend Class Tables
 
     Private Function QuitApp() As Boolean
         QuitApp = False
-        Dim retc As Short
-        retc = MsgBox("Don't you want to have another try?" & Chr(13) & Chr(13) & "Click 'Yes' to try again." & Chr(13) & "Click 'No'  to quit the program.", 36, "Try Again or Quit?")
-        ' 36 is Yes/No with a question icon, and 7 is No, so only No quits.
-        If retc = 7 Then QuitApp = True
+        Dim retc As MsgBoxResult
+        retc = MsgBox("Don't you want to have another try?" & vbCr & vbCr & "Click 'Yes' to try again." & vbCr & "Click 'No'  to quit the program.", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Try Again or Quit?")
+        If retc = MsgBoxResult.No Then QuitApp = True
     End Function
 
     Private Sub ShowResults()
@@ -425,7 +423,7 @@ Partial Friend Class Tables
     End Sub
 
     Private Sub SetQuestion()
-        Dim OffQ, i, j, tempans, ta, tb As Short
+        Dim i, j, tempans, ta, tb As Short
         Dim tempq As String
         Dim found As Boolean
         Dim Answer As Label
@@ -436,7 +434,7 @@ Partial Friend Class Tables
             Loop Until (2 ^ (tb - 2) And tableopt)
             ' tenopt 0 gives multipliers 1..10 and tenopt 1 gives 1..12.
             ta = Int(Rnd() * (10 + 2 * tenopt) + 1) 'Larger than 10 for 12's Table
-            tempq = Trim(Str(ta)) & " x " & Trim(Str(tb)) : OffQ = tb
+            tempq = Trim(Str(ta)) & " x " & Trim(Str(tb))
             ' Only an identical string is rejected, so "3 x 4" may follow "4 x 3".
             If tempq <> prevq Then Exit Do
         Loop
@@ -449,7 +447,7 @@ Partial Friend Class Tables
         ' Saved before the swap, so it holds the table being practised. Answer_Click files a miss
         ' under mistakes(tableset - 1), e.g. the 7 table under index 6, and index 0 keeps the
         ' total.
-        tableset = OffQ 'For mistakes array 0,11
+        tableset = tb 'For mistakes array 0,11
         If tb > ta Then tempans = tb : tb = ta : ta = tempans 'Swap so TB < TA
         ' For 8 x 7 (tb 7, ta 8) this gives 56, 63, 49, 64, 48, then 54 or 56. A second 56 is
         ' bumped to 57 below.
@@ -470,7 +468,7 @@ Partial Friend Class Tables
         If tb = 1 Then answers(5) = (tb + 1) * (ta + 1)
         Question.Text = tempq
         Do
-            found = True : ' Assume that the value has not been used.
+            found = True ' Assume that the value has not been used.
             ' See if current loop number matches any prior value.
             For i = 0 To 5
                 ' Only later duplicates are bumped, so answers(0), the right product, never
@@ -503,7 +501,7 @@ Partial Friend Class Tables
     End Sub
 
     Private Sub TestTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestTimer.Tick
-        Dim acctemp As Short
+        Dim speedtwips As Short
         timegone += 1
         If done > 0 Then acc = Int(100 * correct / done)
         ' At 40 twips per percent, 100% is 4000 twips, the same full length the speed bar is
@@ -526,9 +524,9 @@ Partial Friend Class Tables
         Accuracy3b.Text = Trim(Str(acc)) & "%  accuracy"
         ' Int truncates. spe keeps the last value here, and that is the value ShowResults grades.
         spe = Int(correct * 120 / timegone)
-        acctemp = 100 * spe
-        If acctemp > 4000 Then acctemp = 4000
-        Speed2.Width = TwipsToPixelsX(acctemp)
+        speedtwips = 100 * spe
+        If speedtwips > 4000 Then speedtwips = 4000
+        Speed2.Width = TwipsToPixelsX(speedtwips)
         If spe > 40 Then
             Speed2.BackColor = System.Drawing.Color.Magenta
         ElseIf spe >= 30 Then
@@ -548,7 +546,6 @@ Partial Friend Class Tables
 
     Private Sub TimesIcon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _TimesIcon_0.Click, _TimesIcon_1.Click
         Dim PasswordTxt As String
-        Dim k As Short
         My.Computer.Audio.Stop()
         My.Computer.Audio.Play(My.Resources.SOUNDS_CLICK09, AudioPlayMode.Background)
         If Not passwordon Then
@@ -558,23 +555,21 @@ Partial Friend Class Tables
             ' entered", while Cancel returns "" and shows nothing.
             PasswordTxt = InputBox("Enter password to clear Top 10", "Password Entry", " ")
             If PasswordTxt = " " And password1 <> " " Then
-                k = MsgBox("No password entered", 48, "Password Entry")
+                MsgBox("No password entered", MsgBoxStyle.Exclamation, "Password Entry")
             Else
                 If PasswordTxt = password1 Then
                     ZeroTopTen()
                 ElseIf PasswordTxt <> "" Then
-                    k = MsgBox("Wrong password", 48, "Password Entry")
+                    MsgBox("Wrong password", MsgBoxStyle.Exclamation, "Password Entry")
                 End If
             End If
         End If
     End Sub
 
     Private Sub TopScore1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TopScore1.Click
-        Dim Temp As String
         My.Computer.Audio.Stop()
         My.Computer.Audio.Play(My.Resources.SOUNDS_CLICK09, AudioPlayMode.Background)
-        Temp = TopScore1.Text
-        If Temp = "View Top Ten" Then
+        If TopScore1.Text = "View Top Ten" Then
             NumQFrame.Visible = False
             DoneFrame.Visible = False
             ResultFrame.Visible = False

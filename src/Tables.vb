@@ -1,5 +1,3 @@
-Imports VB = Microsoft.VisualBasic
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Friend Class Tables
 	Inherits System.Windows.Forms.Form
